@@ -11,6 +11,7 @@ Public Class MemoryStatus
     ''' dwLength gets the marshalled size of this class on creation; as a class passed ByVal, the
     ''' native call can still fill the fields.
     ''' </summary>
+    <System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential)> _
     Public Class MEMORYSTATUS
         Public dwLength As Integer = _
             System.Runtime.InteropServices.Marshal.SizeOf(Me)
