@@ -3,7 +3,6 @@
  * restart request through KernelIoControl is written as a line instead of restarting anything.
  * Settings: COREDLL_TOTALPHYS and COREDLL_AVAILPHYS (bytes; else this machine's memory) and
  * COREDLL_LOG (file that restart lines are appended to; else standard output). */
-#include <limits.h>
 #include <stdint.h>
 #include <stdio.h>
 #include <stdlib.h>
