@@ -26,6 +26,8 @@ Public Class InfoTestfase
         ' The form has no border; minus one keeps the right and bottom lines visible.
         frmGraphics.DrawRectangle(LinePen, 0, 0, Me.Width - 1, Me.Height - 1)
         frmGraphics.Dispose()
+        LinePen.Dispose()
+        BrushColor.Dispose()
     End Sub
 
 

@@ -22,6 +22,8 @@ Public Class Lizenzschlüssel
         Malen = Me.CreateGraphics()
         Malen.DrawRectangle(Farbe, 2, 2, 235, 70)
         Malen.Dispose()
+        Farbe.Dispose()
+        hgBrush.Dispose()
         RamenGezeichnet = True
     End Sub
 
@@ -98,6 +100,7 @@ Public Class Lizenzschlüssel
         cmdEnde.Visible = False
         cmdEnde.Refresh()
         inÜbersichtTestfase.ShowDialog()
+        inÜbersichtTestfase.Dispose()
         cmdEnde.Visible = True
         cmdEnde.Refresh()
         Timer.Enabled = True

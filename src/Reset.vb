@@ -56,6 +56,8 @@ Public Class Reset
         ' because anything drawn through CreateGraphics is lost on the next repaint.
         objGrafik.DrawRectangle(Rahmen, panSpeicher.Left - 1, panSpeicher.Top - 1, panSpeicher.Width + 1, panSpeicher.Height + 1)
         objGrafik.Dispose()
+        Rahmen.Dispose()
+        ZeichnenBrush.Dispose()
     End Sub
 
     Private Sub Reset_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -103,6 +105,7 @@ Public Class Reset
             ' Refresh repaints the hidden panel before the modal dialog blocks this form.
             panLizenz.Refresh()
             InfoTestfase.ShowDialog()
+            InfoTestfase.Dispose()
             panLizenz.Visible = True
             If Lizenz > 30 Then
                 cmdReset.Enabled = False
@@ -148,6 +151,7 @@ Public Class Reset
         panLizenz.Visible = False
         panLizenz.Refresh()
         InfoTestfase.ShowDialog()
+        InfoTestfase.Dispose()
         panLizenz.Visible = True
         panLizenz.Refresh()
     End Sub
@@ -164,6 +168,7 @@ Public Class Reset
         cmdEnde.Visible = False
         cmdEnde.Refresh()
         Lizenzschlüssel.ShowDialog()
+        Lizenzschlüssel.Dispose()
         cmdReset.Visible = True
         cmdReset.Refresh()
         cmdEnde.Visible = True
