@@ -28,19 +28,15 @@ Public Class Reset
     '---Reset Auslösen---
     Public Sub SoftReset()
         Dim IOCTL_HAL_REBOOT As Integer = &H101003C
-        Dim dret As Integer
-        dret = 0
-        KernelIoControl(IOCTL_HAL_REBOOT, IntPtr.Zero, 0, IntPtr.Zero, 0, dret)
+        KernelIoControl(IOCTL_HAL_REBOOT, IntPtr.Zero, 0, IntPtr.Zero, 0, 0)
     End Sub
 
     Public Sub HardReset()
         Dim IOCTL_HAL_REBOOT As Integer = &H101003C
-        Dim dret As Integer
-        dret = 0
         ' The clean-reboot flag has to be set before the reboot request, since the device restarts
         ' inside KernelIoControl.
         SetCleanRebootFlag()
-        KernelIoControl(IOCTL_HAL_REBOOT, IntPtr.Zero, 0, IntPtr.Zero, 0, dret)
+        KernelIoControl(IOCTL_HAL_REBOOT, IntPtr.Zero, 0, IntPtr.Zero, 0, 0)
     End Sub
 
     Public Sub RamenZeichnen()
@@ -62,7 +58,6 @@ Public Class Reset
 
     Private Sub Reset_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim MemStat As MemoryStatus.MEMORYSTATUS
-        Dim txt As String
         Dim InfoTestfase As InfoTestfase
 
         Me.WindowState = FormWindowState.Maximized
@@ -78,11 +73,9 @@ Public Class Reset
             MemoryStatus.GlobalMemoryStatus(MemStat)
             labSpeicherTxT.Visible = False
 
-            txt = labSpeicherTxT.Text
-
             ' 1048576 bytes is one MB. Example: 31457280 free of 62914560 gives "30MB / 60MB
             ' (50%)" and a bar half the panel width.
-            labSpeicher.Text = txt & "  " & Math.Round(MemStat.dwAvailPhys / 1048576, 2).ToString & "MB / " & _
+            labSpeicher.Text = labSpeicherTxT.Text & "  " & Math.Round(MemStat.dwAvailPhys / 1048576, 2).ToString & "MB / " & _
             Math.Round(MemStat.dwTotalPhys / 1048576, 2).ToString & "MB  (" & _
             Math.Round(MemStat.dwAvailPhys / MemStat.dwTotalPhys * 100, 0) & "%) "
 
